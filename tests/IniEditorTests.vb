@@ -1,5 +1,3 @@
-Imports Xunit
-
 Public Class IniEditorTests
     <Fact>
     Public Sub IniVarKeepsFieldsAndOwnOptions()
